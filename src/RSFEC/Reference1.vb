@@ -34,7 +34,7 @@ Namespace com.sap.bi.et.Communication.RSFEC
         ''' </summary>
         <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/RSFEC_DATA_WRITE", RequestNamespace:="urn:sap-com:document:sap:rfc:functions", RequestElementName:="RSFEC_DATA_WRITE", ResponseNamespace:="urn:sap-com:document:sap:rfc:functions", ResponseElementName:="RSFEC_DATA_WRITE.Response")>  _
         Public Overridable Sub RSFEC_DATA_WRITE(<System.Xml.Serialization.XmlElementAttribute("E_SUBRC", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef E_SUBRC As Integer, <System.Xml.Serialization.XmlArrayAttribute("I_T_DATA", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified), System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef I_T_DATA As RSFECTable)
-            Dim rfcFunction As SAP.Middleware.Connector.IRfcFunction
+            Dim rfcFunction As Global.SAP.Middleware.Connector.IRfcFunction
             Dim rfcReturnString As String = Nothing
             ' E_SUBRC is handed to the create and invoke calls. If no function object comes back,
             ' nothing is sent and E_SUBRC keeps whatever value it had after this call.

@@ -388,16 +388,16 @@ Namespace com.sap.bi.et.Communication.RS_MIME_BROWSER
 		''' Read at the start of every call, so it must be set before the first one. Changing it
 		''' between calls sends the later calls to the new destination.
 		''' </summary>
-		public Property NCoDestination() As SAP.Middleware.Connector.RfcDestination
+		public Property NCoDestination() As Global.SAP.Middleware.Connector.RfcDestination
 			Get
 				return mNCoDestination
 			End Get
-			Set(ByVal value As SAP.Middleware.Connector.RfcDestination)
+			Set(ByVal value As Global.SAP.Middleware.Connector.RfcDestination)
 				mNCoDestination = value
 			End Set
 		End Property
 		
-		Private mNCoDestination As SAP.Middleware.Connector.RfcDestination
+		Private mNCoDestination As Global.SAP.Middleware.Connector.RfcDestination
 		
 		''' <summary>
 		''' RequestElementName must match the remote function name exactly, and ResponseElementName
@@ -410,7 +410,7 @@ Namespace com.sap.bi.et.Communication.RS_MIME_BROWSER
 			 System.Xml.Serialization.XmlArrayItemAttribute("item", Form:=Schema.XmlSchemaForm.Unqualified, IsNullable:=False)> ByRef E_T_FOLDERS As RSER_X_MIME_URLTable,<System.Xml.Serialization.XmlArrayAttribute("E_T_MESSAGE", IsNullable:=False, Form:=Schema.XmlSchemaForm.Unqualified), _
 			 System.Xml.Serialization.XmlArrayItemAttribute("item", Form:=Schema.XmlSchemaForm.Unqualified, IsNullable:=False)> ByRef E_T_MESSAGE As BICS_PROV_T_MESSAGE)
 			' If no function object is created, the sub returns without touching any ByRef output.
-			Dim _nco_function As SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(mNCoDestination, "RS_BEX_MIME_GET_FOLDERS_FILES", 0)
+			Dim _nco_function As Global.SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(mNCoDestination, "RS_BEX_MIME_GET_FOLDERS_FILES", 0)
 			If _nco_function IsNot Nothing Then
 				_nco_function.SetValue("I_CHECK_AUTHORITY", I_CHECK_AUTHORITY)
 				_nco_function.SetValue("I_FOLDER_NAME", I_FOLDER_NAME)
@@ -438,7 +438,7 @@ Namespace com.sap.bi.et.Communication.RS_MIME_BROWSER
 			 System.Xml.Serialization.XmlArrayItemAttribute("item", Form:=Schema.XmlSchemaForm.Unqualified, IsNullable:=False)> ByRef C_T_MIMES As RSER_X_MIME_URLTable,<System.Xml.Serialization.XmlArrayAttribute("E_T_MESSAGE", IsNullable:=False, Form:=Schema.XmlSchemaForm.Unqualified), _
 			 System.Xml.Serialization.XmlArrayItemAttribute("item", Form:=Schema.XmlSchemaForm.Unqualified, IsNullable:=False)> ByRef E_T_MESSAGE As BICS_PROV_T_MESSAGE,<System.Xml.Serialization.XmlArrayAttribute("E_T_MIME_DATA", IsNullable:=False, Form:=Schema.XmlSchemaForm.Unqualified), _
 			 System.Xml.Serialization.XmlArrayItemAttribute("item", Form:=Schema.XmlSchemaForm.Unqualified, IsNullable:=False)> ByRef E_T_MIME_DATA As RSER_X_MIME_DATATable)
-			Dim _nco_function As SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(mNCoDestination, "RS_BEX_GET_MIMES", 0)
+			Dim _nco_function As Global.SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(mNCoDestination, "RS_BEX_GET_MIMES", 0)
 			If _nco_function IsNot Nothing Then
 				' C_T_MIMES works both ways: its rows are sent first, then the returned table is
 				' written into the same object. Keep a copy if the request rows are needed

@@ -24,7 +24,7 @@ Public Class BExGeneratedRZX2
     ''' be set before the first call. Replacing it sends all later calls, from this instance, to the
     ''' new destination.
     ''' </summary>
-    Private mNCoDestination As SAP.Middleware.Connector.RfcDestination
+    Private mNCoDestination As Global.SAP.Middleware.Connector.RfcDestination
     
     Public Const X_MESSAGE As String = "X_MESSAGE"
     
@@ -36,7 +36,7 @@ Public Class BExGeneratedRZX2
     ''' Exposes the destination that all calls use. Setting it has no other effect and triggers no
     ''' connection here.
     ''' </summary>
-    Public Property NCoDestination() As SAP.Middleware.Connector.RfcDestination
+    Public Property NCoDestination() As Global.SAP.Middleware.Connector.RfcDestination
         Get
             Return Me.mNCoDestination
         End Get
@@ -67,7 +67,7 @@ Public Class BExGeneratedRZX2
         ' E_SUBRC goes in ByRef, so the helper can write a status into it before anything is sent.
         ' If no function object comes back, nothing is sent and every other output argument keeps
         ' the value the caller passed in.
-        Dim mRfcFunction As SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_BTMP_SET", E_SUBRC)
+        Dim mRfcFunction As Global.SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_BTMP_SET", E_SUBRC)
         If (Not (mRfcFunction) Is Nothing) Then
             ' This scalar import is set directly on the function. NCo checks the parameter name at
             ' run time, so a name that does not match the backend's interface fails only when this
@@ -129,7 +129,7 @@ Public Class BExGeneratedRZX2
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef E_T_MESSAGE As BICS_PROV_T_MESSAGE _
                     , <System.Xml.Serialization.XmlArrayAttribute("E_T_TEXT", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified), _
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef E_T_TEXT As RSZW_X_TEMPLATETEXTTable)
-        Dim mRfcFunction As SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_BTMP_GET", E_SUBRC)
+        Dim mRfcFunction As Global.SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_BTMP_GET", E_SUBRC)
         If (Not (mRfcFunction) Is Nothing) Then
             Nco3Support.FillImportSapStructure(mRfcFunction, "I_S_PARAMS", GetType(RSDT_IPAR_OBJGET), I_S_PARAMS)
             If Nco3Support.InvokeRfcFunction(Me.mNCoDestination, mRfcFunction, E_SUBRC) Then
@@ -163,7 +163,7 @@ Public Class BExGeneratedRZX2
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef E_T_USEDBY As RSZW_USELISTTable _
                     , <System.Xml.Serialization.XmlArrayAttribute("I_T_PARAMS", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified), _
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef I_T_PARAMS As RSZW_IPAR_OBJDELETETable)
-        Dim mRfcFunction As SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_OBJECT_DELETE", E_SUBRC)
+        Dim mRfcFunction As Global.SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_OBJECT_DELETE", E_SUBRC)
         If (Not (mRfcFunction) Is Nothing) Then
             Nco3Support.FillImportSapTable(mRfcFunction, "I_T_PARAMS", GetType(RSZW_IPAR_OBJDELETE), I_T_PARAMS)
             If Nco3Support.InvokeRfcFunction(Me.mNCoDestination, mRfcFunction, E_SUBRC) Then
@@ -194,7 +194,7 @@ Public Class BExGeneratedRZX2
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef I_T_FILTER As RSZW_FILTERTable _
                     , <System.Xml.Serialization.XmlArrayAttribute("I_T_PARAMS", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified), _
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef I_T_PARAMS As RSZW_IPAR_OOBJGETTable)
-        Dim mRfcFunction As SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_OPEN_OBJECTS_GET", E_SUBRC)
+        Dim mRfcFunction As Global.SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_OPEN_OBJECTS_GET", E_SUBRC)
         If (Not (mRfcFunction) Is Nothing) Then
             ' C_T_PROPS is both an import here and an export below. The caller's table is
             ' overwritten after a successful invoke.
@@ -224,7 +224,7 @@ Public Class BExGeneratedRZX2
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef E_T_MESSAGE As BICS_PROV_T_MESSAGE _
                     , <System.Xml.Serialization.XmlArrayAttribute("I_T_PARAMS", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified), _
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef I_T_PARAMS As RSZW_IPAR_OBJDEQUEUETable)
-        Dim mRfcFunction As SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_BOBJ_DEQUEUE", E_SUBRC)
+        Dim mRfcFunction As Global.SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_BOBJ_DEQUEUE", E_SUBRC)
         If (Not (mRfcFunction) Is Nothing) Then
             Nco3Support.FillImportSapTable(mRfcFunction, "I_T_PARAMS", GetType(RSZW_IPAR_OBJDEQUEUE), I_T_PARAMS)
             If Nco3Support.InvokeRfcFunction(Me.mNCoDestination, mRfcFunction, E_SUBRC) Then
@@ -257,7 +257,7 @@ Public Class BExGeneratedRZX2
                     , <System.Xml.Serialization.XmlElementAttribute("E_SUBRC", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef E_SUBRC As Integer _
                     , <System.Xml.Serialization.XmlArrayAttribute("E_T_MESSAGE", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified), _
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef E_T_MESSAGE As BICS_PROV_T_MESSAGE)
-        Dim mRfcFunction As SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_MIG3X70_DATA_GET", E_SUBRC)
+        Dim mRfcFunction As Global.SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_MIG3X70_DATA_GET", E_SUBRC)
         If (Not (mRfcFunction) Is Nothing) Then
             ' No import is set before this call, so the backend runs with whatever defaults it has
             ' for its inputs. The function takes no arguments from the caller.
@@ -290,7 +290,7 @@ Public Class BExGeneratedRZX2
     Public Overridable Sub RZX2_OBJECT_DEQUEUE(<System.Xml.Serialization.XmlElementAttribute("E_SUBRC", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef E_SUBRC As Integer _
                     , <System.Xml.Serialization.XmlArrayAttribute("I_T_PARAMS", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified), _
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef I_T_PARAMS As RSZW_IPAR_OBJDEQUEUETable)
-        Dim mRfcFunction As SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_OBJECT_DEQUEUE", E_SUBRC)
+        Dim mRfcFunction As Global.SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_OBJECT_DEQUEUE", E_SUBRC)
         If (Not (mRfcFunction) Is Nothing) Then
             ' This uses the same row type, RSZW_IPAR_OBJDEQUEUE, as RZX2_BOBJ_DEQUEUE, so one
             ' table type serves both calls.
@@ -313,7 +313,7 @@ Public Class BExGeneratedRZX2
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef E_T_PARAMS As RSZW_EPAR_ESCAPETable _
                     , <System.Xml.Serialization.XmlArrayAttribute("I_T_PARAMS", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified), _
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef I_T_PARAMS As RSZW_IPAR_ESCAPETable)
-        Dim mRfcFunction As SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_HTML_ESCAPE", E_SUBRC)
+        Dim mRfcFunction As Global.SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_HTML_ESCAPE", E_SUBRC)
         If (Not (mRfcFunction) Is Nothing) Then
             Nco3Support.FillImportSapTable(mRfcFunction, "I_T_PARAMS", GetType(RSZW_IPAR_ESCAPE), I_T_PARAMS)
             If Nco3Support.InvokeRfcFunction(Me.mNCoDestination, mRfcFunction, E_SUBRC) Then
@@ -343,7 +343,7 @@ Public Class BExGeneratedRZX2
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef E_T_PARAMS As RSZW_EPAR_ITEMGETTable _
                     , <System.Xml.Serialization.XmlArrayAttribute("I_T_PARAMS", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified), _
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef I_T_PARAMS As RSZW_IPAR_ITEMGETTable)
-        Dim mRfcFunction As SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_ITEM_GET", E_SUBRC)
+        Dim mRfcFunction As Global.SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_ITEM_GET", E_SUBRC)
         If (Not (mRfcFunction) Is Nothing) Then
             Nco3Support.FillImportSapTable(mRfcFunction, "I_T_PARAMS", GetType(RSZW_IPAR_ITEMGET), I_T_PARAMS)
             If Nco3Support.InvokeRfcFunction(Me.mNCoDestination, mRfcFunction, E_SUBRC) Then
@@ -369,7 +369,7 @@ Public Class BExGeneratedRZX2
     Public Overridable Sub RZX2_TREE_DELETE_RFC(<System.Xml.Serialization.XmlElementAttribute("E_SUBRC", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef E_SUBRC As Integer _
                     , <System.Xml.Serialization.XmlArrayAttribute("I_T_PARAMS", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified), _
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef I_T_PARAMS As RSZW_IPAR_OBJ_DELETETable)
-        Dim mRfcFunction As SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_TREE_DELETE_RFC", E_SUBRC)
+        Dim mRfcFunction As Global.SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_TREE_DELETE_RFC", E_SUBRC)
         If (Not (mRfcFunction) Is Nothing) Then
             Nco3Support.FillImportSapTable(mRfcFunction, "I_T_PARAMS", GetType(RSZW_IPAR_OBJ_DELETE), I_T_PARAMS)
             If Nco3Support.InvokeRfcFunction(Me.mNCoDestination, mRfcFunction, E_SUBRC) Then
@@ -398,7 +398,7 @@ Public Class BExGeneratedRZX2
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef E_T_PARAMS As RSZW_EPAR_ITEMSETTable _
                     , <System.Xml.Serialization.XmlArrayAttribute("I_T_PARAMS", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified), _
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef I_T_PARAMS As RSZW_IPAR_ITEMSETTable)
-        Dim mRfcFunction As SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_ITEM_SET", E_SUBRC)
+        Dim mRfcFunction As Global.SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_ITEM_SET", E_SUBRC)
         If (Not (mRfcFunction) Is Nothing) Then
             ' All five tables are filled before the single invoke. The backend receives them
             ' together in one call.
@@ -430,7 +430,7 @@ Public Class BExGeneratedRZX2
     Public Overridable Sub RZX2_OBJECT_ENQUEUE(<System.Xml.Serialization.XmlElementAttribute("E_SUBRC", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef E_SUBRC As Integer _
                     , <System.Xml.Serialization.XmlArrayAttribute("I_T_PARAMS", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified), _
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef I_T_PARAMS As RSZW_IPAR_OBJENQUEUETable)
-        Dim mRfcFunction As SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_OBJECT_ENQUEUE", E_SUBRC)
+        Dim mRfcFunction As Global.SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_OBJECT_ENQUEUE", E_SUBRC)
         If (Not (mRfcFunction) Is Nothing) Then
             Nco3Support.FillImportSapTable(mRfcFunction, "I_T_PARAMS", GetType(RSZW_IPAR_OBJENQUEUE), I_T_PARAMS)
             If Nco3Support.InvokeRfcFunction(Me.mNCoDestination, mRfcFunction, E_SUBRC) Then
@@ -451,7 +451,7 @@ Public Class BExGeneratedRZX2
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef E_T_LIST As W3HTMLTable _
                     , <System.Xml.Serialization.XmlArrayAttribute("I_T_PARAMS", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified), _
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef I_T_PARAMS As RSZW_IPAR_STYLESHTable)
-        Dim mRfcFunction As SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_GET_STYLESHEETS", E_SUBRC)
+        Dim mRfcFunction As Global.SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_GET_STYLESHEETS", E_SUBRC)
         If (Not (mRfcFunction) Is Nothing) Then
             Nco3Support.FillImportSapTable(mRfcFunction, "I_T_PARAMS", GetType(RSZW_IPAR_STYLESH), I_T_PARAMS)
             If Nco3Support.InvokeRfcFunction(Me.mNCoDestination, mRfcFunction, E_SUBRC) Then
@@ -470,7 +470,7 @@ Public Class BExGeneratedRZX2
     Public Overridable Sub RZX2_IVIEW_SAVE(<System.Xml.Serialization.XmlElementAttribute("E_SUBRC", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef E_SUBRC As Integer _
                     , <System.Xml.Serialization.XmlArrayAttribute("I_T_PARAMS", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified), _
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef I_T_PARAMS As RSZW_IPAR_URLSETTable)
-        Dim mRfcFunction As SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_IVIEW_SAVE", E_SUBRC)
+        Dim mRfcFunction As Global.SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_IVIEW_SAVE", E_SUBRC)
         If (Not (mRfcFunction) Is Nothing) Then
             Nco3Support.FillImportSapTable(mRfcFunction, "I_T_PARAMS", GetType(RSZW_IPAR_URLSET), I_T_PARAMS)
             If Nco3Support.InvokeRfcFunction(Me.mNCoDestination, mRfcFunction, E_SUBRC) Then
@@ -507,7 +507,7 @@ Public Class BExGeneratedRZX2
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef E_T_TEMPLATE As RSZW_TEMPLATETable _
                     , <System.Xml.Serialization.XmlArrayAttribute("I_T_PARAMS", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified), _
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef I_T_PARAMS As RSZW_IPAR_TMPLINFOGETTable)
-        Dim mRfcFunction As SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_TEMPLATE_INFO_GET", E_SUBRC)
+        Dim mRfcFunction As Global.SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_TEMPLATE_INFO_GET", E_SUBRC)
         If (Not (mRfcFunction) Is Nothing) Then
             Nco3Support.FillImportSapTable(mRfcFunction, "C_T_ITEM", GetType(RSZW_ITEM), C_T_ITEM)
             Nco3Support.FillImportSapTable(mRfcFunction, "C_T_QUERYVIEW", GetType(RSZW_QUERYVIEW), C_T_QUERYVIEW)
@@ -550,7 +550,7 @@ Public Class BExGeneratedRZX2
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef E_T_PARAMS As RSZW_EPAR_TMPLSETTable _
                     , <System.Xml.Serialization.XmlArrayAttribute("I_T_PARAMS", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified), _
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef I_T_PARAMS As RSZW_IPAR_TMPLSETTable)
-        Dim mRfcFunction As SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_TEMPLATE_SET", E_SUBRC)
+        Dim mRfcFunction As Global.SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_TEMPLATE_SET", E_SUBRC)
         If (Not (mRfcFunction) Is Nothing) Then
             ' I_TEMPLATE is the only scalar import and is set directly on the function, before the
             ' tables.
@@ -591,7 +591,7 @@ Public Class BExGeneratedRZX2
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef I_T_HEADTXT As RSDT_X_HEADTXTTable _
                     , <System.Xml.Serialization.XmlArrayAttribute("I_T_TEXT", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified), _
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef I_T_TEXT As RSZW_X_TEMPLATETEXTTable)
-        Dim mRfcFunction As SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_BITM_SET", E_SUBRC)
+        Dim mRfcFunction As Global.SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_BITM_SET", E_SUBRC)
         If (Not (mRfcFunction) Is Nothing) Then
             mRfcFunction.SetValue("I_DATA", I_DATA)
             Nco3Support.FillImportSapStructure(mRfcFunction, "I_S_PARAMS", GetType(RSDT_IPAR_OBJSET), I_S_PARAMS)
@@ -622,7 +622,7 @@ Public Class BExGeneratedRZX2
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef E_T_PARAMS As RSZW_EPAR_OBJSAVECHKTable _
                     , <System.Xml.Serialization.XmlArrayAttribute("I_T_PARAMS", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified), _
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef I_T_PARAMS As RSZW_IPAR_OBJSAVECHKTable)
-        Dim mRfcFunction As SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_OBJECT_SAVE_CHECK", E_SUBRC)
+        Dim mRfcFunction As Global.SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_OBJECT_SAVE_CHECK", E_SUBRC)
         If (Not (mRfcFunction) Is Nothing) Then
             Nco3Support.FillImportSapTable(mRfcFunction, "I_T_PARAMS", GetType(RSZW_IPAR_OBJSAVECHK), I_T_PARAMS)
             If Nco3Support.InvokeRfcFunction(Me.mNCoDestination, mRfcFunction, E_SUBRC) Then
@@ -645,7 +645,7 @@ Public Class BExGeneratedRZX2
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef E_T_MESSAGE As BICS_PROV_T_MESSAGE _
                     , <System.Xml.Serialization.XmlArrayAttribute("I_T_PARAMS", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified), _
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef I_T_PARAMS As RSZW_IPAR_OBJENQUEUETable)
-        Dim mRfcFunction As SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_BOBJ_ENQUEUE", E_SUBRC)
+        Dim mRfcFunction As Global.SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_BOBJ_ENQUEUE", E_SUBRC)
         If (Not (mRfcFunction) Is Nothing) Then
             Nco3Support.FillImportSapTable(mRfcFunction, "I_T_PARAMS", GetType(RSZW_IPAR_OBJENQUEUE), I_T_PARAMS)
             If Nco3Support.InvokeRfcFunction(Me.mNCoDestination, mRfcFunction, E_SUBRC) Then
@@ -670,7 +670,7 @@ Public Class BExGeneratedRZX2
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef E_T_TREENODES As RSZW_TREENODESTable _
                     , <System.Xml.Serialization.XmlArrayAttribute("I_T_PARAMS", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified), _
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef I_T_PARAMS As RZX2_IPAR_NODE_PROPERTIESTable)
-        Dim mRfcFunction As SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_NODE_MANIPULATION", E_SUBRC)
+        Dim mRfcFunction As Global.SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_NODE_MANIPULATION", E_SUBRC)
         If (Not (mRfcFunction) Is Nothing) Then
             Nco3Support.FillImportSapTable(mRfcFunction, "I_T_PARAMS", GetType(RZX2_IPAR_NODE_PROPERTIES), I_T_PARAMS)
             If Nco3Support.InvokeRfcFunction(Me.mNCoDestination, mRfcFunction, E_SUBRC) Then
@@ -708,7 +708,7 @@ Public Class BExGeneratedRZX2
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef E_T_PARAMS As RSZW_EPAR_TMPLGETTable _
                     , <System.Xml.Serialization.XmlArrayAttribute("I_T_PARAMS", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified), _
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef I_T_PARAMS As RSZW_IPAR_TMPLGETTable)
-        Dim mRfcFunction As SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_TEMPLATE_GET", E_SUBRC)
+        Dim mRfcFunction As Global.SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_TEMPLATE_GET", E_SUBRC)
         If (Not (mRfcFunction) Is Nothing) Then
             Nco3Support.FillImportSapTable(mRfcFunction, "C_T_TEMPLATE", GetType(RSZW_TEMPLATE), C_T_TEMPLATE)
             Nco3Support.FillImportSapTable(mRfcFunction, "I_T_PARAMS", GetType(RSZW_IPAR_TMPLGET), I_T_PARAMS)
@@ -747,7 +747,7 @@ Public Class BExGeneratedRZX2
         ' This is the only call that uses the helper overloads without E_SUBRC, and the method has
         ' no status argument. A failure to create or invoke the function cannot be seen by the
         ' caller, except that E_T_TLOGO_PROPERTIES is left as it was passed in.
-        Dim mRfcFunction As SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_TLOGO_TEXTS_GET")
+        Dim mRfcFunction As Global.SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_TLOGO_TEXTS_GET")
         If (Not (mRfcFunction) Is Nothing) Then
             mRfcFunction.SetValue("I_ACTION", I_ACTION)
             mRfcFunction.SetValue("I_OBJVERS", I_OBJVERS)
@@ -781,7 +781,7 @@ Public Class BExGeneratedRZX2
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef E_T_MESSAGE As BICS_PROV_T_MESSAGE _
                     , <System.Xml.Serialization.XmlArrayAttribute("E_T_TEXT", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified), _
                      System.Xml.Serialization.XmlArrayItemAttribute("item", IsNullable:=false, Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> ByRef E_T_TEXT As RSZW_X_TEMPLATETEXTTable)
-        Dim mRfcFunction As SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_BITM_GET", E_SUBRC)
+        Dim mRfcFunction As Global.SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RZX2_BITM_GET", E_SUBRC)
         If (Not (mRfcFunction) Is Nothing) Then
             Nco3Support.FillImportSapStructure(mRfcFunction, "I_S_PARAMS", GetType(RSDT_IPAR_OBJGET), I_S_PARAMS)
             If Nco3Support.InvokeRfcFunction(Me.mNCoDestination, mRfcFunction, E_SUBRC) Then

@@ -296,7 +296,7 @@ Namespace com.sap.bi.et.Communication.SUNI
 	<System.Web.Services.WebServiceBindingAttribute(Name:="dummy.Binding", [Namespace]:="urn:sap-com:document:sap:rfc:functions")> _
 	<System.Serializable()> _
 	Public Class BExGeneratedSUNI
-		Private mNCoDestination As SAP.Middleware.Connector.RfcDestination
+		Private mNCoDestination As Global.SAP.Middleware.Connector.RfcDestination
 		Private mFirstTicket As String
 		Private mSecondTicket As String
 		Private mMetadataCall As Boolean
@@ -308,11 +308,11 @@ Namespace com.sap.bi.et.Communication.SUNI
 		''' </summary>
 		Public Const FUNCTION_NOT_EXIST As String = "FUNCTION_NOT_EXIST"
 
-		Public Property NCoDestination() As SAP.Middleware.Connector.RfcDestination
+		Public Property NCoDestination() As Global.SAP.Middleware.Connector.RfcDestination
 			Get
 				Return mNCoDestination
 			End Get
-			Set(ByVal value As SAP.Middleware.Connector.RfcDestination)
+			Set(ByVal value As Global.SAP.Middleware.Connector.RfcDestination)
 				mNCoDestination = value
 			End Set
 		End Property
@@ -374,7 +374,7 @@ Namespace com.sap.bi.et.Communication.SUNI
 			Dim id As Integer
 			' id goes to InvokeRfcFunction along with function_, so creation and invocation share
 			' the same value.
-			Dim function_ As SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(mNCoDestination, "FUNCTION_EXISTS", id)
+			Dim function_ As Global.SAP.Middleware.Connector.IRfcFunction = Nco3Support.CreateRfcFunction(mNCoDestination, "FUNCTION_EXISTS", id)
 			MetaDataCall = False
 			' Without a function object there is nothing to call, so the ByRef outputs keep the
 			' values the caller passed in.
