@@ -296,7 +296,7 @@ Namespace com.sap.bi.et.Communication.RRXWS
                     ' [RETURN] is bracketed because Return is a keyword in Visual Basic. The
                     ' structure is only written back here and is never sent, so anything the
                     ' caller puts in it does not reach the backend.
-                    Nco3Support.FillExportSapStructure(rfcFunc, "BAPIRET2", GetType(BAPIRET2), [RETURN])
+                    Nco3Support.FillExportSapStructure(rfcFunc, "RETURN", GetType(BAPIRET2), [RETURN])
                     Nco3Support.FillExportSapTable(rfcFunc, "E_T_ATTR_DEP", GetType(RRXWS_RENDERER_DEP), CType(E_T_ATTR_DEP, System.Collections.CollectionBase), True)
                     Nco3Support.FillExportSapTable(rfcFunc, "E_T_ATTRIBUTE", GetType(RRXWS_ATTRIBUTE), CType(E_T_ATTRIBUTE, System.Collections.CollectionBase), True)
                     Nco3Support.FillExportSapTable(rfcFunc, "E_T_RENDERER", GetType(RRXWS_RENDERER), CType(E_T_RENDERER, System.Collections.CollectionBase), True)
@@ -326,7 +326,7 @@ Namespace com.sap.bi.et.Communication.RRXWS
                 Nco3Support.FillImportSapStructure(rfcFunc, "C_S_RETURN", GetType(BAPIRET2), C_S_RETURN)
                 If Nco3Support.InvokeRfcFunction(Me.mNCoDestination, rfcFunc, 0, Nothing) Then
                     ' The structure is copied before E_T_HTML. Both copies happen only on success.
-                    Nco3Support.FillExportSapStructure(rfcFunc, "BAPIRET2", GetType(BAPIRET2), C_S_RETURN)
+                    Nco3Support.FillExportSapStructure(rfcFunc, "C_S_RETURN", GetType(BAPIRET2), C_S_RETURN)
                     Nco3Support.FillExportSapTable(rfcFunc, "E_T_HTML", GetType(W3HTML), CType(E_T_HTML, System.Collections.CollectionBase), True)
                 End If
             End If
@@ -405,7 +405,7 @@ Namespace com.sap.bi.et.Communication.RRXWS
                 Nco3Support.FillImportSapTable(rfcFunc, "I_T_CUSTOM_ATR", GetType(BAPICONTEN), I_T_CUSTOM_ATR)
                 Nco3Support.FillImportSapTable(rfcFunc, "I_T_NAMED_ATR", GetType(RRXWS_RENDER_ATR), I_T_NAMED_ATR)
                 If Nco3Support.InvokeRfcFunction(Me.mNCoDestination, rfcFunc, 0, Nothing) Then
-                    Nco3Support.FillExportSapStructure(rfcFunc, "BAPIRET2", GetType(BAPIRET2), C_S_RETURN)
+                    Nco3Support.FillExportSapStructure(rfcFunc, "C_S_RETURN", GetType(BAPIRET2), C_S_RETURN)
                 End If
             End If
         End Sub
@@ -453,7 +453,7 @@ Namespace com.sap.bi.et.Communication.RRXWS
                     End If
                     ' C_S_RETURN and E_T_MSG are written once the invoke succeeds, whatever
                     ' E_SUBRC holds.
-                    Nco3Support.FillExportSapStructure(rfcFunc, "BAPIRET2", GetType(BAPIRET2), C_S_RETURN)
+                    Nco3Support.FillExportSapStructure(rfcFunc, "C_S_RETURN", GetType(BAPIRET2), C_S_RETURN)
                     Nco3Support.FillExportSapTable(rfcFunc, "E_T_MSG", GetType(W3HTML), CType(E_T_MSG, System.Collections.CollectionBase), True)
                 End If
             End If
@@ -546,7 +546,7 @@ Namespace com.sap.bi.et.Communication.RRXWS
                 If Nco3Support.InvokeRfcFunction(Me.mNCoDestination, rfcFunc, 0, Nothing) Then
                     ' The structure is copied before the tables. All of these copies happen only
                     ' on success.
-                    Nco3Support.FillExportSapStructure(rfcFunc, "BAPIRET2", GetType(BAPIRET2), C_S_RETURN)
+                    Nco3Support.FillExportSapStructure(rfcFunc, "C_S_RETURN", GetType(BAPIRET2), C_S_RETURN)
                     Nco3Support.FillExportSapTable(rfcFunc, "E_T_ATR", GetType(RRX_ATR), CType(E_T_ATR, System.Collections.CollectionBase), True)
                     Nco3Support.FillExportSapTable(rfcFunc, "E_T_CEL", GetType(RRX_CEL), CType(E_T_CEL, System.Collections.CollectionBase), True)
                     Nco3Support.FillExportSapTable(rfcFunc, "E_T_CON", GetType(RRX_CON), CType(E_T_CON, System.Collections.CollectionBase), True)
@@ -607,7 +607,7 @@ Namespace com.sap.bi.et.Communication.RRXWS
                 Nco3Support.FillImportSapStructure(rfcFunc, "C_S_RETURN", GetType(BAPIRET2), C_S_RETURN)
 
                 If Nco3Support.InvokeRfcFunction(Me.mNCoDestination, rfcFunc, 0, Nothing) Then
-                    Nco3Support.FillExportSapStructure(rfcFunc, "BAPIRET2", GetType(BAPIRET2), C_S_RETURN)
+                    Nco3Support.FillExportSapStructure(rfcFunc, "C_S_RETURN", GetType(BAPIRET2), C_S_RETURN)
                     ' Both attribute tables are filled only on success. Their row classes match
                     ' those of RRXWS_LOAD_ITEM_I.
                     Nco3Support.FillExportSapTable(rfcFunc, "E_T_CUSTOM_ATR", GetType(BAPICONTEN), CType(E_T_CUSTOM_ATR, System.Collections.CollectionBase), True)

@@ -305,10 +305,16 @@ Public Class Nco3Support
         ' The Static lock in a Shared method is one object for the whole process, so every Invoke
         ' through this helper runs one at a time, across all destinations and threads.
         SyncLock NCoTransactionLock
-            iIRfcFunction.Invoke(iNCoDestination)
+            Try
+                iIRfcFunction.Invoke(iNCoDestination)
+            Catch cException As RfcBaseException
+                ' A failed call gives False, the name of the backend's exception in eErrMsg and
+                ' the code 20000 in eSubrc.
+                eSubrc = 20000
+                eErrMsg = cException.Key
+                Return False
+            End Try
         End SyncLock
-        ' True is returned whenever Invoke returns; failures surface only as exceptions from
-        ' Invoke, and eSubrc and eErrMsg are never set here.
         InvokeRfcFunction = True
     End Function
 

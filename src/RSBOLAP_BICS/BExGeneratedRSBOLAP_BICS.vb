@@ -68,7 +68,7 @@ Public Class BExGeneratedRSBOLAP_BICS
                 ' the row class used for that table's rows.
                 Nco3Support.FillExportSapTable(sapFunction, "E_T_DATA_MANAGER", GetType(RSDDSTATDM), E_T_DATA_MANAGER, True)
                 Nco3Support.FillExportSapTable(sapFunction, "E_T_MESSAGE", GetType(BICS_PROV_MESSAGE), E_T_MESSAGE, True)
-                Nco3Support.FillExportSapTable(sapFunction, "E_T_OLAP", GetType(RSSTA_S_EVENTINPUT), E_T_OLAP, True)
+                Nco3Support.FillExportSapTable(sapFunction, "E_T_OLAP", GetType(RSSTA_S_STATOLAP), E_T_OLAP, True)
             End If
         End If
 	End Sub

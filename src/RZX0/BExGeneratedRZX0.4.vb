@@ -169,7 +169,7 @@ Namespace com.sap.bi.et.Communication.RZX0
                 Nco3Support.FillImportSapTable(rfcFunction, "I_T_PARAMS", GetType(RSZX_IPAR_MEMBER_TEXT_GET), I_T_PARAMS)
                 ' C_T_DEP goes out alongside I_T_PARAMS, so the caller's rows for it must be in
                 ' place before the call.
-                Nco3Support.FillImportSapTable(rfcFunction, "C_T_DEP", GetType(RSRDEPTable), C_T_DEP)
+                Nco3Support.FillImportSapTable(rfcFunction, "C_T_DEP", GetType(RSRDEP), C_T_DEP)
                 If Nco3Support.InvokeRfcFunction(mNCoDestination, rfcFunction, E_SUBRC, Nothing) Then
                     ' Both member identifiers and both texts are read only after a successful
                     ' invocation. They are assigned even when the status later turns out nonzero.
@@ -183,7 +183,7 @@ Namespace com.sap.bi.et.Communication.RZX0
                     ' C_T_DEP was sent as an import above and is refilled here from the response.
                     ' The same table object carries both the request rows and the reply rows.
                     Nco3Support.FillExportSapTable(rfcFunction, "C_T_DEP", GetType(RSRDEP), CType(C_T_DEP, CollectionBase), True)
-                    Nco3Support.FillExportSapTable(rfcFunction, "E_T_PARAMS", GetType(RSZX_IPAR_MEMBER_TEXT_GET), CType(E_T_PARAMS, CollectionBase), True)
+                    Nco3Support.FillExportSapTable(rfcFunction, "E_T_PARAMS", GetType(RSZX_EPAR_MEMBER_TEXT_GET), CType(E_T_PARAMS, CollectionBase), True)
                 End If
             End If
         End Sub

@@ -50,7 +50,7 @@ Public Overridable Sub RSZ_X_MEMBER_TEXT_GET_740(<System.Xml.Serialization.XmlEl
                     E_SUBRC = CType(Nco3Support.GetExportParameter(oRfcFunction, "E_SUBRC"), Integer)
                 End If
                 Nco3Support.FillExportSapTable(oRfcFunction, "C_T_DEP", GetType(RSR_X_DEP), CType(C_T_DEP, CollectionBase), True)
-                Nco3Support.FillExportSapTable(oRfcFunction, "E_T_PARAMS", GetType(RSZX_IPAR_MEMBER_TEXT_GET), CType(E_T_PARAMS, CollectionBase), True)
+                Nco3Support.FillExportSapTable(oRfcFunction, "E_T_PARAMS", GetType(RSZX_EPAR_MEMBER_TEXT_GET), CType(E_T_PARAMS, CollectionBase), True)
             End If
         End If
     End Sub

@@ -95,7 +95,7 @@ Public Overridable Sub RSZ_X_OPEN_DELETE(<System.Xml.Serialization.XmlElementAtt
         [function] = Nco3Support.CreateRfcFunction(Me.mNCoDestination, "RSZ_X_OPEN_DELETE", E_SUBRC)
         If (Not ([function]) Is Nothing) Then
             Nco3Support.FillImportSapTable([function], "I_T_ALERTS", GetType(RSZ_X_TREECONTENT), I_T_ALERTS)
-            Nco3Support.FillImportSapTable([function], "I_T_NODES_TREE", GetType(RSZ_X_TREECONTENT), I_T_NODES_TREE)
+            Nco3Support.FillImportSapTable([function], "I_T_NODES_TREE", GetType(RSBB_NODES_TREE), I_T_NODES_TREE)
             Nco3Support.FillImportSapTable([function], "I_T_PARAMS", GetType(RSZX_IPAR_OPEN_DELETE), I_T_PARAMS)
             Nco3Support.FillImportSapTable([function], "I_T_RRI", GetType(RSZX_RRI_TREECONTENT), I_T_RRI)
             Nco3Support.FillImportSapTable([function], "I_T_TREECONTENT", GetType(RSZ_X_TREECONTENT), I_T_TREECONTENT)

@@ -208,7 +208,7 @@ Public Class BExGeneratedRZX2
                 ' This replaces the caller's C_T_PROPS with the backend's version of the table.
                 Nco3Support.FillExportSapTable(mRfcFunction, "C_T_PROPS", GetType(RSZW_PROPERTIES), C_T_PROPS, True)
                 Nco3Support.FillExportSapTable(mRfcFunction, "E_T_NODES", GetType(RSZW_TREENODES), E_T_NODES, True)
-                Nco3Support.FillExportSapTable(mRfcFunction, "E_T_PARAMS", GetType(RSZW_IPAR_OOBJGET), E_T_PARAMS, True)
+                Nco3Support.FillExportSapTable(mRfcFunction, "E_T_PARAMS", GetType(RSZW_EPAR_OOBJGET), E_T_PARAMS, True)
             End If
         End If
     End Sub
@@ -568,7 +568,7 @@ Public Class BExGeneratedRZX2
                 Nco3Support.FillExportSapTable(mRfcFunction, "C_T_BLOBDATA", GetType(RSZW_BLOBDATA), C_T_BLOBDATA, True)
                 Nco3Support.FillExportSapTable(mRfcFunction, "C_T_BLOBINFO", GetType(RSZW_BLOBINFO), C_T_BLOBINFO, True)
                 Nco3Support.FillExportSapTable(mRfcFunction, "C_T_TEMPLATE", GetType(RSZW_TEMPLATE), C_T_TEMPLATE, True)
-                Nco3Support.FillExportSapTable(mRfcFunction, "E_T_PARAMS", GetType(RSZW_IPAR_TMPLSET), E_T_PARAMS, True)
+                Nco3Support.FillExportSapTable(mRfcFunction, "E_T_PARAMS", GetType(RSZW_EPAR_TMPLSET), E_T_PARAMS, True)
             End If
         End If
     End Sub
