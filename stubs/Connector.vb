@@ -14,6 +14,7 @@ Namespace SAP.Middleware.Connector
         [BYTE] = 2
         BCD = 3
         FLOAT = 7
+        INT = 8
         [STRING] = 17
         XSTRING = 18
         [STRUCTURE] = 99
@@ -66,6 +67,8 @@ Namespace SAP.Middleware.Connector
                     Return System.Convert.ToDecimal(If(value, 0D), CultureInfo.InvariantCulture)
                 Case RfcDataType.FLOAT
                     Return System.Convert.ToDouble(If(value, 0.0), CultureInfo.InvariantCulture)
+                Case RfcDataType.INT
+                    Return System.Convert.ToInt32(If(value, 0), CultureInfo.InvariantCulture)
                 Case RfcDataType.BYTE, RfcDataType.XSTRING
                     Return CType(value, Byte())
                 Case RfcDataType.STRUCTURE
