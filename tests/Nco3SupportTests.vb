@@ -139,8 +139,11 @@ Public Class Nco3SupportTests
 
     <Fact>
     Public Sub ParameterTablesComeBackInTheirExportRowClass()
-        For Each name As String In {"RSZ_X_MEMBER_TEXT_GET_740", "RZX2_TEMPLATE_SET"}
-            backend.Serve(name, Sub(f) AddRow(f.GetTable("E_T_PARAMS"), "DUMMY", name), "I_CHECK_EXISTANCE", "I_IOBJNM", "I_LANGU", "I_MEMBER_EXT", "I_SELTP", "I_TEMPLATE") _
+        For Each served As String() In {
+                New String() {"RSZ_X_MEMBER_TEXT_GET_740", "I_CHECK_EXISTANCE", "I_IOBJNM", "I_LANGU", "I_MEMBER_EXT", "I_SELTP"},
+                New String() {"RZX2_TEMPLATE_SET", "I_TEMPLATE"}}
+            Dim name As String = served(0)
+            backend.Serve(name, Sub(f) AddRow(f.GetTable("E_T_PARAMS"), "DUMMY", name), served.Skip(1).ToArray()) _
                 .Add("E_T_PARAMS", RfcDataType.TABLE, lineType:=New RfcMetadata("DUMMY"))
         Next
         Dim memberParameters As New RZX0.RSZX_EPAR_MEMBER_TEXT_GETTable()
