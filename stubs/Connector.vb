@@ -15,6 +15,7 @@ Namespace SAP.Middleware.Connector
         BCD = 3
         FLOAT = 7
         INT = 8
+        INT2 = 9
         [STRING] = 17
         XSTRING = 18
         [STRUCTURE] = 99
@@ -69,6 +70,8 @@ Namespace SAP.Middleware.Connector
                     Return System.Convert.ToDouble(If(value, 0.0), CultureInfo.InvariantCulture)
                 Case RfcDataType.INT
                     Return System.Convert.ToInt32(If(value, 0), CultureInfo.InvariantCulture)
+                Case RfcDataType.INT2
+                    Return System.Convert.ToInt16(If(value, 0), CultureInfo.InvariantCulture)
                 Case RfcDataType.BYTE, RfcDataType.XSTRING
                     Return CType(value, Byte())
                 Case RfcDataType.STRUCTURE

@@ -381,4 +381,36 @@ Public Class JobTests
         Assert.Equal(2, reports.Count)
         Assert.Equal("SALES_2026", reports(1).LINE)
     End Sub
+
+    <Fact>
+    Public Sub ResultSetsOfSeveralDataProvidersInOneCall()
+        Dim cells As New Dictionary(Of String, Double()) From {{"DP_SALES", {10.5, 20.0}}, {"DP_STOCK", {7.25}}}
+        backend.Serve("RSR_NET_RESULTSET_GET_MASS", Sub(f)
+                                                        Dim sent As IRfcTable = f.GetTable("C_T_DATAPROVIDERS")
+                                                        For index As Integer = 0 To sent.RowCount - 1
+                                                            sent.CurrentIndex = index
+                                                            Dim values As Double() = cells(sent.GetString("DPNAME"))
+                                                            sent.SetValue("MAX_X", values.Length)
+                                                            For x As Integer = 1 To values.Length
+                                                                AddRow(f.GetTable("E_T_GRID_DATA"), "DPNO", sent.GetString("DPNO"), "X", x, "Y", 1, "DATA", values(x - 1))
+                                                            Next
+                                                        Next
+                                                    End Sub, "I_APPLICATION") _
+            .Add("E_SUBRC", RfcDataType.INT) _
+            .Add("C_T_DATAPROVIDERS", RfcDataType.TABLE, lineType:=New RfcMetadata("DPNAME").Add("DPNO", RfcDataType.INT2).Add("MAX_X", RfcDataType.INT)) _
+            .Add("E_T_GRID_DATA", RfcDataType.TABLE, lineType:=New RfcMetadata().Add("DPNO", RfcDataType.INT2).Add("X", RfcDataType.INT).Add("Y", RfcDataType.INT).Add("DATA", RfcDataType.FLOAT))
+        Dim proxy As New RSR.BExGeneratedRSR_XLS_RFC() With {.NCoDestination = destination}
+        Dim subrc As Integer
+        Dim providers As New RSR.RSR_NET_S_DPTable()
+        providers.Add(New RSR.RSR_NET_S_DP() With {.Dpno = 1, .Dpname = "DP_SALES"})
+        providers.Add(New RSR.RSR_NET_S_DP() With {.Dpno = 2, .Dpname = "DP_STOCK"})
+        Dim grid As New RSR.RSR_NET_GRID_DATA_MASSTable()
+
+        proxy.Rsr_Net_Resultset_Get_Mass("APP", subrc, providers, Nothing, Nothing, Nothing, grid, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+
+        Assert.Equal(0, subrc)
+        Assert.Equal(2, providers(0).Max_X)
+        Assert.Equal({1S, 1S, 2S}, grid.Cast(Of RSR.RSR_NET_GRID_DATA_MASS)().Select(Function(row) row.Dpno))
+        Assert.Equal(7.25, grid(2).Data)
+    End Sub
 End Class
