@@ -413,4 +413,31 @@ Public Class JobTests
         Assert.Equal({1S, 1S, 2S}, grid.Cast(Of RSR.RSR_NET_GRID_DATA_MASS)().Select(Function(row) row.Dpno))
         Assert.Equal(7.25, grid(2).Data)
     End Sub
+
+    <Fact>
+    Public Sub ComponentTextsComeBackInTheLanguageSent()
+        Dim texts As New Dictionary(Of String, String) From {{"D:E1", "Umsatz"}, {"D:E2", "Menge"}, {"E:E1", "Sales"}}
+        backend.Serve("RSZ_X_COMPONENT_GET", Sub(f)
+                                                 Dim rows As IRfcTable = f.GetTable("C_T_ELTTXT_UI")
+                                                 For index As Integer = 0 To rows.RowCount - 1
+                                                     rows.CurrentIndex = index
+                                                     rows.SetValue("TXTLG", texts(f.GetString("I_LANGUAGE") & ":" & rows.GetString("ELTUID")))
+                                                 Next
+                                             End Sub, "I_BY_INFOCUBE", "I_COMPID", "I_COMPUID", "I_DESIGNTIME_CALL", "I_GENUNIID", "I_LANGUAGE", "I_OBJVERS", "I_QD_VERSION",
+                                             "I_TEMPLATE_TYPE", "I_USE_BUFFER", "I_VARIABLE_INFOOBJECT", "I_VARIABLE_TYPES", "I_WITH_TEMPLATES", "E_BACKUP_EXISTS", "E_COMPUID") _
+            .Add("E_SUBRC", RfcDataType.INT) _
+            .Add("C_T_ELTTXT_UI", RfcDataType.TABLE, lineType:=New RfcMetadata("ELTUID", "LINE_NUMBER", "TXTLG"))
+        Dim proxy As New RZX0.BExGeneratedRZX0() With {.NCoDestination = destination}
+        Dim backupExists, compUid As String
+        Dim subrc As Integer
+        Dim elementTexts As New RZX0.RSZ_X_ELTTXT_UITable()
+        elementTexts.Add(New RZX0.RSZ_X_ELTTXT_UI() With {.ELTUID = "E1"})
+        elementTexts.Add(New RZX0.RSZ_X_ELTTXT_UI() With {.ELTUID = "E2"})
+
+        proxy.RSZ_X_COMPONENT_GET("", "ZSALES", "", "", "", "D", "A", "", "", "", "", "", "", backupExists, compUid, subrc,
+                                  Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, elementTexts, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
+
+        Assert.Equal(0, subrc)
+        Assert.Equal({"Umsatz", "Menge"}, elementTexts.Cast(Of RZX0.RSZ_X_ELTTXT_UI)().Select(Function(row) row.TXTLG))
+    End Sub
 End Class

@@ -65,6 +65,7 @@ Namespace com.sap.bi.et.Communication.RZX0
                 lRfcFunction.SetValue("I_USE_BUFFER", I_USE_BUFFER)
                 lRfcFunction.SetValue("I_OBJVERS", I_OBJVERS)
                 lRfcFunction.SetValue("I_DESIGNTIME_CALL", I_DESIGNTIME_CALL)
+                lRfcFunction.SetValue("I_LANGUAGE", I_LANGUAGE)
                 ' The C_T_ tables are changing tables. Each is sent here and read back after the
                 ' call with the same name and row type. Keep each import pair in step with its
                 ' export pair, or rows go out as one type and come back as another.
@@ -77,6 +78,7 @@ Namespace com.sap.bi.et.Communication.RZX0
                 ' This row type is RSZELTTXT, without the _X_ infix, to match RSZELTTXTTable. It
                 ' is not a misspelling of a sibling type.
                 Nco3Support.FillImportSapTable(lRfcFunction, "C_T_ELTTXT", GetType(RSZELTTXT), C_T_ELTTXT)
+                Nco3Support.FillImportSapTable(lRfcFunction, "C_T_ELTTXT_UI", GetType(RSZ_X_ELTTXT_UI), C_T_ELTTXT_UI)
                 Nco3Support.FillImportSapTable(lRfcFunction, "C_T_ELTPRIO", GetType(RSZ_X_ELTPRIO), C_T_ELTPRIO)
                 Nco3Support.FillImportSapTable(lRfcFunction, "C_T_ELTPROP", GetType(RSZ_X_ELTPROP), C_T_ELTPROP)
                 Nco3Support.FillImportSapTable(lRfcFunction, "C_T_ELTXREF", GetType(RSZ_X_ELTXREF), C_T_ELTXREF)
@@ -113,6 +115,7 @@ Namespace com.sap.bi.et.Communication.RZX0
                     Nco3Support.FillExportSapTable(lRfcFunction, "C_T_ELTATTR", GetType(RSZ_X_ELTATTR), CType(C_T_ELTATTR, System.Collections.CollectionBase), True)
                     Nco3Support.FillExportSapTable(lRfcFunction, "C_T_ELTDIR", GetType(RSZ_X_ELTDIR), CType(C_T_ELTDIR, System.Collections.CollectionBase), True)
                     Nco3Support.FillExportSapTable(lRfcFunction, "C_T_ELTTXT", GetType(RSZELTTXT), CType(C_T_ELTTXT, System.Collections.CollectionBase), True)
+                    Nco3Support.FillExportSapTable(lRfcFunction, "C_T_ELTTXT_UI", GetType(RSZ_X_ELTTXT_UI), CType(C_T_ELTTXT_UI, System.Collections.CollectionBase), True)
                     Nco3Support.FillExportSapTable(lRfcFunction, "C_T_ELTPRIO", GetType(RSZ_X_ELTPRIO), CType(C_T_ELTPRIO, System.Collections.CollectionBase), True)
                     Nco3Support.FillExportSapTable(lRfcFunction, "C_T_ELTPROP", GetType(RSZ_X_ELTPROP), CType(C_T_ELTPROP, System.Collections.CollectionBase), True)
                     Nco3Support.FillExportSapTable(lRfcFunction, "C_T_ELTXREF", GetType(RSZ_X_ELTXREF), CType(C_T_ELTXREF, System.Collections.CollectionBase), True)
