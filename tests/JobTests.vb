@@ -424,7 +424,7 @@ Public Class JobTests
                                                      rows.SetValue("TXTLG", texts(f.GetString("I_LANGUAGE") & ":" & rows.GetString("ELTUID")))
                                                  Next
                                              End Sub, "I_BY_INFOCUBE", "I_COMPID", "I_COMPUID", "I_DESIGNTIME_CALL", "I_GENUNIID", "I_LANGUAGE", "I_OBJVERS", "I_QD_VERSION",
-                                             "I_TEMPLATE_TYPE", "I_USE_BUFFER", "I_VARIABLE_INFOOBJECT", "I_VARIABLE_TYPES", "I_WITH_TEMPLATES", "E_BACKUP_EXISTS", "E_COMPUID") _
+                                             "I_TEMPLATE_TYPE", "I_USE_BUFFER", "I_VARIABLE_INFOOBJECT", "I_VARIABLE_TYPES", "I_WITH_TEMPLATES") _
             .Add("E_SUBRC", RfcDataType.INT) _
             .Add("C_T_ELTTXT_UI", RfcDataType.TABLE, lineType:=New RfcMetadata("ELTUID", "LINE_NUMBER", "TXTLG"))
         Dim proxy As New RZX0.BExGeneratedRZX0() With {.NCoDestination = destination}
