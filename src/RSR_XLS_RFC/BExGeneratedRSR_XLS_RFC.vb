@@ -196,7 +196,7 @@ Namespace com.sap.bi.et.Communication.RSR_XLS_RFC
                     Nco3Support.FillExportSapTable(fce, "E_T_RANGES", GetType(RRX_RANGES), CType(E_T_Ranges, System.Collections.CollectionBase), True)
                     Nco3Support.FillExportSapTable(fce, "E_T_SYMBOLS", GetType(RSR_XLS_SYMBOLS), CType(E_T_Symbols, System.Collections.CollectionBase), True)
                     Nco3Support.FillExportSapTable(fce, "E_T_TEXT", GetType(RRX_TEXT), CType(E_T_Text, System.Collections.CollectionBase), True)
-                    Nco3Support.FillExportSapTable(fce, "E_T_Txt_Elements", GetType(RRX_TXT_SYMBOLS), CType(E_T_Txt_Elements, System.Collections.CollectionBase), True)
+                    Nco3Support.FillExportSapTable(fce, "E_T_TXT_ELEMENTS", GetType(RRX_TXT_SYMBOLS), CType(E_T_Txt_Elements, System.Collections.CollectionBase), True)
                 end if
             end If
         End Sub
