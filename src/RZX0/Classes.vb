@@ -314,6 +314,7 @@ Namespace com.sap.bi.et.Communication.RZX0
     ''' <summary>
     ''' Row type with a single string field. A new row holds Nothing in TDLINE.
     ''' </summary>
+    <System.Serializable()> _
     Public Class HTMLLINE
 
         Private _TDLINE As String
@@ -334,8 +335,7 @@ Namespace com.sap.bi.et.Communication.RZX0
     End Class
 
     ''' <summary>
-    ''' Typed table for HTMLLINE rows. This class carries the Serializable attribute, while HTMLLINE
-    ''' itself does not.
+    ''' Typed table for HTMLLINE rows.
     ''' </summary>
     <System.Serializable()> _
     Public Class HTMLLINETable
@@ -650,6 +650,7 @@ Namespace com.sap.bi.et.Communication.RZX0
     ''' Row type keyed by the two strings ELTUID1 and ELTUID2. NUM_SCALE and NUM_PREC are held as
     ''' strings, not numbers, so they need converting before any arithmetic.
     ''' </summary>
+    <System.Serializable()> _
     Public Class RRX_CEL
 
         Private _ELTUID1 As String

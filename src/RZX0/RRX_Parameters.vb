@@ -124,6 +124,7 @@ Namespace com.sap.bi.et.Communication.RZX0
     End Class
 
 
+    <System.Serializable()> _
     Public Class RRX_MESG
         Public Property ZEILE As String
         Public Property MSGTY As String
@@ -204,6 +205,7 @@ Namespace com.sap.bi.et.Communication.RZX0
     ''' <summary>
     ''' One ID/VALUE pair. Both read Nothing until set.
     ''' </summary>
+    <System.Serializable()> _
     Public Class RRX_PROPERTIES
         Public Property ID As String
         Public Property VALUE As String
@@ -275,6 +277,7 @@ Namespace com.sap.bi.et.Communication.RZX0
     ''' Axis-dimension row with the same properties as RRX_DIM. Keep the two lists identical when
     ''' either one changes.
     ''' </summary>
+    <System.Serializable()> _
     Public Class RRX_X_DIM
         Public Property IOBJNM As String
         Public Property IOBJTXT As String

@@ -5,6 +5,7 @@ Namespace com.sap.bi.et.Communication.RZX0
 ''' validation, including values whose names suggest dates, flags or numbers. Callers must convert
 ''' and check the values themselves.
 ''' </summary>
+<System.Serializable()> _
 Public Class RRX_X_FAC
 
     ''' <summary>

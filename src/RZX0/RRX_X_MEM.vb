@@ -4,6 +4,7 @@ Namespace com.sap.bi.et.Communication.RZX0
 ''' Every field is a String, including POSIT, HIDDEN and DRILLSTATE. Sorting or flag tests on them
 ''' therefore compare text, not numbers or Booleans. For example, "10" sorts before "9".
 ''' </summary>
+<System.Serializable()> _
 Public Class RRX_X_MEM
 
     Private _IOBJNM As String

@@ -4,6 +4,7 @@ Namespace com.sap.bi.et.Communication.RZX0
 ''' The member list matches RSRDEP exactly, yet the two types are unrelated. An RSRDEP instance is
 ''' not an RSR_X_DEP and must be copied property by property.
 ''' </summary>
+<System.Serializable()> _
 Public Class RSR_X_DEP
 
     Private _CHANM As String
