@@ -38,7 +38,7 @@ Public Class RSZX_ATTRINMTable
     ''' Gibt den Typ der Elemente in der Auflistung zurueck.
     ''' <returns>System.Type</returns>
     ''' </summary>
-    Public Function GetElementType() As System.Type
+    Public Overrides Function GetElementType() As System.Type
         ' Keep in step with CreateNewRow and the Item cast.
         Return GetType(RSZX_ATTRINM)
     End Function
@@ -46,7 +46,7 @@ Public Class RSZX_ATTRINMTable
     ''' Erstellen ein neues Objekt von diesem Typ.
     ''' <returns>RSZX_ATTRINM</returns>
     ''' </summary>
-    Public Function CreateNewRow() As Object
+    Public Overrides Function CreateNewRow() As Object
         ' Every call returns a new, empty row as Object. The caller adds it.
         Return New RSZX_ATTRINM
     End Function
