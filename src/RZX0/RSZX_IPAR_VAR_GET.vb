@@ -63,7 +63,7 @@ Namespace com.sap.bi.et.Communication.RZX0
       End Set
    End Property
    Dim _DATEVARS As String
-    Public Property DATEVARS() As String
+   <System.Xml.Serialization.XmlElement(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)> Public Property DATEVARS() As String
         Get
             Return _DATEVARS
         End Get
