@@ -386,11 +386,13 @@ Namespace com.sap.bi.et.Communication.SUNI
 
 			FunctionCall = True
 			' The only failure that returns False is an error text equal to FUNCTION_NOT_EXIST.
-			' Any other failure goes on to read the export parameters below.
+			' Any other failure throws with the error text.
 			If Not Nco3Support.InvokeRfcFunction(mNCoDestination, function_, id, errors) Then
 				If errors = FUNCTION_NOT_EXIST Then
 					Return False
 				End If
+				FunctionCall = False
+				Throw New Exception(errors)
 			End If
 			FunctionCall = False
 
