@@ -348,7 +348,9 @@ Public Class JobTests
     Public Sub FunctionExistsAnswersForKnownAndUnknownFunctions()
         Dim groups As New Dictionary(Of String, String) From {{"RSZ_X_QUERY_GET", "RSZX"}, {"RZX2_ITEM_GET", "RZX2"}}
         backend.Serve("FUNCTION_EXISTS", Sub(f)
-                                             If Not groups.ContainsKey(f.GetString("FUNCNAME")) Then
+                                             If f.GetString("FUNCNAME") = "RSAH_CALL_SERVER" Then
+                                                 Throw New RfcBaseException("not authorized", "NO_AUTHORITY")
+                                             ElseIf Not groups.ContainsKey(f.GetString("FUNCNAME")) Then
                                                  Throw New RfcBaseException("no such function", "FUNCTION_NOT_EXIST")
                                              End If
                                              f.SetValue("GROUP", groups(f.GetString("FUNCNAME")))
@@ -361,6 +363,7 @@ Public Class JobTests
         Assert.Equal("RSZX", group)
         Assert.Equal("LRSZXU01", include)
         Assert.False(proxy.FUNCTION_EXISTS("Z_NONE", group, include, functionNamespace, area))
+        Assert.Equal("NO_AUTHORITY", Assert.Throws(Of Exception)(Function() proxy.FUNCTION_EXISTS("RSAH_CALL_SERVER", group, include, functionNamespace, area)).Message)
     End Sub
 
     <Fact>
