@@ -7,7 +7,7 @@ Imports System.Globalization
 
 Namespace SAP.Middleware.Connector
 
-    ' CHAR, NUM, BYTE, STRING and XSTRING keep the numbers that Nco3Support tests.
+    ' CHAR, NUM and BYTE stay in a row: Nco3Support tests them as the range CHAR To BYTE.
     Public Enum RfcDataType
         [CHAR] = 0
         NUM = 1

@@ -175,7 +175,7 @@ Public Class Nco3Support
             ' GetTable throws when the name is not a table of this function. MetaObjectExists
             ' separates an absent name, which is expected, from one that exists but failed; both
             ' exit without change.
-            cSAPTable = CType(iIRfcFunction, IRfcDataContainer).GetTable(iTableName)
+            cSAPTable = iIRfcFunction.GetTable(iTableName)
         Catch cException As Exception
             ' Table not present in metadata
             ' Do additional checks, might not be exception
@@ -248,7 +248,7 @@ Public Class Nco3Support
         Dim cException As Exception
 
         Try
-            cStructure = CType(iIRfcFunction, IRfcDataContainer).GetStructure(iStructureName)
+            cStructure = iIRfcFunction.GetStructure(iStructureName)
         Catch cException
             ' Structure not present in metadata
             If MetaObjectExists(iIRfcFunction, iStructureName) Then
@@ -273,7 +273,7 @@ Public Class Nco3Support
 
         ' write the values back to the RFC function
 
-        CType(iIRfcFunction, IRfcDataContainer).SetValue(iStructureName, cStructure)
+        iIRfcFunction.SetValue(iStructureName, cStructure)
     End Sub
 
     Friend Shared Function MetaObjectExists(ByVal iIRfcFunction As IRfcFunction, ByVal iElementName As String) As Boolean
@@ -338,7 +338,7 @@ Public Class Nco3Support
 
         ' Read the structure from the RfcDataContainer
         Try
-            cStructure = CType(iIRfcFunction, IRfcDataContainer).GetStructure(iStructureName)
+            cStructure = iIRfcFunction.GetStructure(iStructureName)
         Catch iException
             ' Structure was not fetched
             If MetaObjectExists(iIRfcFunction, iStructureName) Then
@@ -359,18 +359,18 @@ Public Class Nco3Support
             eIndex = cIndices(iIndex)
             If eIndex >= 0 Then
                 Select Case cStructure.Metadata(eIndex).DataType
-                    ' The enum values 0 to 2, 17 and 18 are copied with GetValue, without
+                    ' CHAR, NUM, BYTE, STRING and XSTRING are copied with GetValue, without
                     ' type-specific conversion.
-                    Case CType(0, RfcDataType) To CType(2, RfcDataType), CType(17, RfcDataType), CType(18, RfcDataType)
-                        properties(iIndex).SetValue(propertyInfo, CType(cStructure, IRfcDataContainer).GetValue(eIndex), Nothing)
+                    Case RfcDataType.CHAR To RfcDataType.BYTE, RfcDataType.STRING, RfcDataType.XSTRING
+                        properties(iIndex).SetValue(propertyInfo, cStructure.GetValue(eIndex), Nothing)
                     Case RfcDataType.BCD
                         ' GetDecimal keeps the exact decimal value, so the property must accept
                         ' Decimal or SetValue throws.
-                        properties(iIndex).SetValue(propertyInfo, CType(cStructure, IRfcDataContainer).GetDecimal(eIndex), Nothing)
+                        properties(iIndex).SetValue(propertyInfo, cStructure.GetDecimal(eIndex), Nothing)
                     Case RfcDataType.FLOAT
                         ' The property must accept Double; the debugger check below flags any
                         ' other type.
-                        properties(iIndex).SetValue(propertyInfo, CType(cStructure, IRfcDataContainer).GetDouble(eIndex), Nothing)
+                        properties(iIndex).SetValue(propertyInfo, cStructure.GetDouble(eIndex), Nothing)
                         If Debugger.IsAttached Then
                             If Not properties(iIndex).PropertyType.Equals(GetType(Double)) Then
                                 Debugger.Break()
@@ -382,7 +382,7 @@ Public Class Nco3Support
                         If Debugger.IsAttached Then
                             Debugger.Break()
                         End If
-                        properties(iIndex).SetValue(propertyInfo, CType(cStructure, IRfcDataContainer).GetValue(eIndex), Nothing)
+                        properties(iIndex).SetValue(propertyInfo, cStructure.GetValue(eIndex), Nothing)
                 End Select
             End If
         Next iIndex
@@ -398,7 +398,7 @@ Public Class Nco3Support
         Dim iException As Exception
 
         Try
-            cSAPTable = CType(iIRfcFunction, IRfcDataContainer).GetTable(iTableName)
+            cSAPTable = iIRfcFunction.GetTable(iTableName)
         Catch iException
             ' Table was not fetched
             If MetaObjectExists(iIRfcFunction, iTableName) Then
@@ -450,17 +450,17 @@ Public Class Nco3Support
                     propertyInfo = iRowStruct
 
                     Select Case cSAPTable.Metadata(eIndex).DataType
-                        Case CType(0, RfcDataType) To CType(2, RfcDataType), CType(17, RfcDataType), CType(18, RfcDataType)
-                            properties(iIndex).SetValue(propertyInfo, CType(cSAPTable, IRfcDataContainer).GetValue(eIndex), Nothing)
+                        Case RfcDataType.CHAR To RfcDataType.BYTE, RfcDataType.STRING, RfcDataType.XSTRING
+                            properties(iIndex).SetValue(propertyInfo, cSAPTable.GetValue(eIndex), Nothing)
                         Case RfcDataType.BCD
                             ' note: GET_DECIMAL is returning a type decimal!
                             ' mapping of BCD to a double brings rounding errors!
                             If Debugger.IsAttached Then
                                 Debugger.Break()
                             End If
-                            properties(iIndex).SetValue(propertyInfo, CType(cSAPTable, IRfcDataContainer).GetDecimal(eIndex), Nothing)
+                            properties(iIndex).SetValue(propertyInfo, cSAPTable.GetDecimal(eIndex), Nothing)
                         Case RfcDataType.FLOAT
-                            properties(iIndex).SetValue(propertyInfo, CType(cSAPTable, IRfcDataContainer).GetDouble(eIndex), Nothing)
+                            properties(iIndex).SetValue(propertyInfo, cSAPTable.GetDouble(eIndex), Nothing)
                             If Debugger.IsAttached Then
                                 If Not properties(iIndex).PropertyType.Equals(GetType(Double)) Then
                                     Debugger.Break()
@@ -470,7 +470,7 @@ Public Class Nco3Support
                             If Debugger.IsAttached Then
                                 Debugger.Break()
                             End If
-                            properties(iIndex).SetValue(propertyInfo, CType(cSAPTable, IRfcDataContainer).GetValue(eIndex), Nothing)
+                            properties(iIndex).SetValue(propertyInfo, cSAPTable.GetValue(eIndex), Nothing)
                     End Select
                 End If
             Next iIndex
@@ -525,7 +525,7 @@ Public Class Nco3Support
 
         ' Only RfcBaseException is caught and gives Nothing; other exceptions reach the caller.
         Try
-            cText = CType(iIRfcFunction, IRfcDataContainer).GetString(iName)
+            cText = iIRfcFunction.GetString(iName)
         Catch cEx As RfcBaseException
         End Try
 
@@ -537,7 +537,7 @@ Public Class Nco3Support
 
         ' Only RfcBaseException is caught and gives Nothing; other exceptions reach the caller.
         Try
-            GetExportParameterAsByteArray = CType(iIRfcFunction, IRfcDataContainer).GetByteArray(iName)
+            GetExportParameterAsByteArray = iIRfcFunction.GetByteArray(iName)
         Catch cEx
             GetExportParameterAsByteArray = Nothing
         End Try

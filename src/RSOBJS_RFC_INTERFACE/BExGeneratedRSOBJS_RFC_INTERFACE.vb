@@ -94,7 +94,7 @@ Namespace com.sap.bi.et.Communication.RSOBJS_RFC_INTERFACE
             ' Any exception from setting I_B4HANA_CLIENT is caught and ignored, so the call goes
             ' on without that import instead of failing.
             Try
-                CType(func, IRfcDataContainer).SetValue("I_B4HANA_CLIENT", I_B4HANA_CLIENT)
+                func.SetValue("I_B4HANA_CLIENT", I_B4HANA_CLIENT)
             Catch ex As Exception
             End Try
             Nco3Support.FillImportSapStructure(func, "I_S_PARAMS", GetType(RSOBJS_S_INIT_PARAMS_RFC), I_S_PARAMS)
@@ -216,8 +216,8 @@ Namespace com.sap.bi.et.Communication.RSOBJS_RFC_INTERFACE
             If func Is Nothing Then Return
             ' Unlike I_B4HANA_CLIENT in RSOBJS_INIT, these two imports are set without a guard, so
             ' an exception here reaches the caller and no call is made.
-            CType(func, IRfcDataContainer).SetValue("I_OBJ_KEY", I_OBJ_KEY)
-            CType(func, IRfcDataContainer).SetValue("I_OBJ_TYPE", I_OBJ_TYPE)
+            func.SetValue("I_OBJ_KEY", I_OBJ_KEY)
+            func.SetValue("I_OBJ_TYPE", I_OBJ_TYPE)
             If (Nco3Support.InvokeRfcFunction(mNCoDestination, func, E_SUBRC, Nothing)) Then
                 If E_SUBRC = 0 Then
                     E_SUBRC = Nco3Support.GetExportParameter(func, "E_SUBRC")

@@ -88,9 +88,9 @@ Namespace com.sap.bi.et.Communication.RSR_XLS_RFC
             ' When no function object comes back, nothing is sent and all ByRef outputs, including
             ' E_Subrc, hold whatever the create step left in them.
             If Not fce Is Nothing then
-                DirectCast(fce, IRfcDataContainer).SetValue("I_INPUT", I_Input)
-                DirectCast(fce, IRfcDataContainer).SetValue("I_INPUT_SIZE", I_Input_Size)
-                DirectCast(fce, IRfcDataContainer).SetValue("I_STATISTIC_STEP_CLOSE", I_Statistic_Step_Close)
+                fce.SetValue("I_INPUT", I_Input)
+                fce.SetValue("I_INPUT_SIZE", I_Input_Size)
+                fce.SetValue("I_STATISTIC_STEP_CLOSE", I_Statistic_Step_Close)
                 Nco3Support.FillImportSapTable(fce, "I_T_INPUT", GetType(RSR_XLS_RAW), I_T_Input)
                 Nco3Support.FillImportSapTable(fce, "I_T_STATISTIC_INFO", GetType(RSSTA_S_EVENTINPUT), I_T_Statistic_Info) 
                 ' E_T_Mime is sent as an import table before the call and refilled from the result
@@ -139,9 +139,9 @@ Namespace com.sap.bi.et.Communication.RSR_XLS_RFC
             ' as E_Url left unchanged.
             fce=Nco3Support.CreateRfcFunction(mNCoDestination,"RSR_NET_LAUNCH_URL_GET", 0)
             If Not fce Is Nothing then
-                DirectCast(fce, IRfcDataContainer).SetValue("I_CREATE_TICKET", I_Create_Ticket)
-                DirectCast(fce, IRfcDataContainer).SetValue("I_OBJNM", I_Objnm)
-                DirectCast(fce, IRfcDataContainer).SetValue("I_OBJTYPE", I_Objtype)
+                fce.SetValue("I_CREATE_TICKET", I_Create_Ticket)
+                fce.SetValue("I_OBJNM", I_Objnm)
+                fce.SetValue("I_OBJTYPE", I_Objtype)
 
                 If Nco3Support.InvokeRfcFunction(mNCoDestination, fce, 0, Nothing) Then
                     E_Url = Nco3Support.GetExportParameter(fce, "E_URL")
@@ -171,8 +171,8 @@ Namespace com.sap.bi.et.Communication.RSR_XLS_RFC
             Dim fce As IRfcFunction
             fce=Nco3Support.CreateRfcFunction(mNCoDestination,"RSR_NET_RESULTSET_GET", E_Subrc)
             If Not fce Is Nothing then
-                DirectCast(fce, IRfcDataContainer).SetValue("I_APPLICATION", I_Application)
-                DirectCast(fce, IRfcDataContainer).SetValue("I_DATAPROVIDERNM", I_Dataprovidernm)
+                fce.SetValue("I_APPLICATION", I_Application)
+                fce.SetValue("I_DATAPROVIDERNM", I_Dataprovidernm)
                 Nco3Support.FillImportSapTable(fce, "I_T_STATISTIC_INFO", GetType(RSSTA_S_EVENTINPUT), I_T_Statistic_Info) 
 
                 If Nco3Support.InvokeRfcFunction(mNCoDestination, fce, E_Subrc, Nothing) Then
@@ -226,7 +226,7 @@ Namespace com.sap.bi.et.Communication.RSR_XLS_RFC
             Dim fce As IRfcFunction
             fce=Nco3Support.CreateRfcFunction(mNCoDestination,"RSR_NET_RESULTSET_GET_MASS", E_Subrc)
             If Not fce Is Nothing then
-                DirectCast(fce, IRfcDataContainer).SetValue("I_APPLICATION", I_Application)
+                fce.SetValue("I_APPLICATION", I_Application)
                 ' C_T_Dataproviders travels both ways. Its rows go out here, and the table is
                 ' refilled from the backend after the call, so the caller sees the backend's
                 ' version.
@@ -287,13 +287,13 @@ Namespace com.sap.bi.et.Communication.RSR_XLS_RFC
             Dim fce As IRfcFunction
             fce=Nco3Support.CreateRfcFunction(mNCoDestination,"RSR_NET_RESULTSET_GET_S", E_Subrc)
             If Not fce Is Nothing then
-                DirectCast(fce, IRfcDataContainer).SetValue("I_APPLICATION", I_Application)
-                DirectCast(fce, IRfcDataContainer).SetValue("I_DATAPROVIDERNM", I_Dataprovidernm)
+                fce.SetValue("I_APPLICATION", I_Application)
+                fce.SetValue("I_DATAPROVIDERNM", I_Dataprovidernm)
                 ' I_WITHBUFFER is set only when the function's metadata lists it. A backend whose
                 ' RSR_NET_RESULTSET_GET_S has no such parameter still gets the call, just without
                 ' the flag.
                 If Nco3Support.MetaObjectExists(fce, "I_WITHBUFFER") Then
-                    DirectCast(fce, IRfcDataContainer).SetValue("I_WITHBUFFER", I_Withbuffer)
+                    fce.SetValue("I_WITHBUFFER", I_Withbuffer)
                 End If
                 Nco3Support.FillImportSapTable(fce, "I_T_STATISTIC_INFO", GetType(RSSTA_S_EVENTINPUT), I_T_Statistic_Info) 
 
