@@ -328,7 +328,6 @@ Public Class Nco3Support
 
         Dim cStructure As IRfcStructure
         Dim properties As PropertyInfo() = iStructureType.GetProperties(BindingFlags.Public Or BindingFlags.Instance)
-        Dim propertyInfo As Object
         Dim eIndex As Integer
 
         Dim cIndices(properties.Length) As Integer
@@ -353,8 +352,6 @@ Public Class Nco3Support
             cIndices(iIndex) = cStructure.Metadata.TryNameToIndex(properties(iIndex).Name)
         Next iIndex
 
-        propertyInfo = cSAPStructure
-
         For iIndex = 0 To properties.Length - 1
             eIndex = cIndices(iIndex)
             If eIndex >= 0 Then
@@ -362,15 +359,15 @@ Public Class Nco3Support
                     ' CHAR, NUM, BYTE, STRING and XSTRING are copied with GetValue, without
                     ' type-specific conversion.
                     Case RfcDataType.CHAR To RfcDataType.BYTE, RfcDataType.STRING, RfcDataType.XSTRING
-                        properties(iIndex).SetValue(propertyInfo, cStructure.GetValue(eIndex), Nothing)
+                        properties(iIndex).SetValue(cSAPStructure, cStructure.GetValue(eIndex), Nothing)
                     Case RfcDataType.BCD
                         ' GetDecimal keeps the exact decimal value, so the property must accept
                         ' Decimal or SetValue throws.
-                        properties(iIndex).SetValue(propertyInfo, cStructure.GetDecimal(eIndex), Nothing)
+                        properties(iIndex).SetValue(cSAPStructure, cStructure.GetDecimal(eIndex), Nothing)
                     Case RfcDataType.FLOAT
                         ' The property must accept Double; the debugger check below flags any
                         ' other type.
-                        properties(iIndex).SetValue(propertyInfo, cStructure.GetDouble(eIndex), Nothing)
+                        properties(iIndex).SetValue(cSAPStructure, cStructure.GetDouble(eIndex), Nothing)
                         If Debugger.IsAttached Then
                             If Not properties(iIndex).PropertyType.Equals(GetType(Double)) Then
                                 Debugger.Break()
@@ -382,7 +379,7 @@ Public Class Nco3Support
                         If Debugger.IsAttached Then
                             Debugger.Break()
                         End If
-                        properties(iIndex).SetValue(propertyInfo, cStructure.GetValue(eIndex), Nothing)
+                        properties(iIndex).SetValue(cSAPStructure, cStructure.GetValue(eIndex), Nothing)
                 End Select
             End If
         Next iIndex
@@ -392,7 +389,6 @@ Public Class Nco3Support
         Dim cSAPTable As IRfcTable
         Dim properties As PropertyInfo() = iStructureType.GetProperties(BindingFlags.Public Or BindingFlags.Instance)
         Dim eIndex As Integer
-        Dim propertyInfo As Object
         Dim cIndices(properties.Length) As Integer
         Dim iIndex As Integer
         Dim iException As Exception
@@ -447,20 +443,19 @@ Public Class Nco3Support
             For iIndex = 0 To properties.Length - 1
                 eIndex = cIndices(iIndex)
                 If eIndex >= 0 Then
-                    propertyInfo = iRowStruct
 
                     Select Case cSAPTable.Metadata(eIndex).DataType
                         Case RfcDataType.CHAR To RfcDataType.BYTE, RfcDataType.STRING, RfcDataType.XSTRING
-                            properties(iIndex).SetValue(propertyInfo, cSAPTable.GetValue(eIndex), Nothing)
+                            properties(iIndex).SetValue(iRowStruct, cSAPTable.GetValue(eIndex), Nothing)
                         Case RfcDataType.BCD
                             ' note: GET_DECIMAL is returning a type decimal!
                             ' mapping of BCD to a double brings rounding errors!
                             If Debugger.IsAttached Then
                                 Debugger.Break()
                             End If
-                            properties(iIndex).SetValue(propertyInfo, cSAPTable.GetDecimal(eIndex), Nothing)
+                            properties(iIndex).SetValue(iRowStruct, cSAPTable.GetDecimal(eIndex), Nothing)
                         Case RfcDataType.FLOAT
-                            properties(iIndex).SetValue(propertyInfo, cSAPTable.GetDouble(eIndex), Nothing)
+                            properties(iIndex).SetValue(iRowStruct, cSAPTable.GetDouble(eIndex), Nothing)
                             If Debugger.IsAttached Then
                                 If Not properties(iIndex).PropertyType.Equals(GetType(Double)) Then
                                     Debugger.Break()
@@ -470,7 +465,7 @@ Public Class Nco3Support
                             If Debugger.IsAttached Then
                                 Debugger.Break()
                             End If
-                            properties(iIndex).SetValue(propertyInfo, cSAPTable.GetValue(eIndex), Nothing)
+                            properties(iIndex).SetValue(iRowStruct, cSAPTable.GetValue(eIndex), Nothing)
                     End Select
                 End If
             Next iIndex
