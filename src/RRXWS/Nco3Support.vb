@@ -443,7 +443,6 @@ Public Class Nco3Support
             For iIndex = 0 To properties.Length - 1
                 eIndex = cIndices(iIndex)
                 If eIndex >= 0 Then
-
                     Select Case cSAPTable.Metadata(eIndex).DataType
                         Case RfcDataType.CHAR To RfcDataType.BYTE, RfcDataType.STRING, RfcDataType.XSTRING
                             properties(iIndex).SetValue(iRowStruct, cSAPTable.GetValue(eIndex), Nothing)
